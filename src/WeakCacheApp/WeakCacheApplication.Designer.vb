@@ -1,0 +1,33 @@
+Option Strict On
+Option Explicit On
+
+
+Imports Dranodex
+Namespace Global.WeakCacheApp
+Friend Class WeakCacheApplication
+    Inherits Global.Microsoft.VisualBasic.ApplicationServices.WindowsFormsApplicationBase
+    
+    <Global.System.Diagnostics.DebuggerStepThroughAttribute()>  _
+    Public Sub New()
+        MyBase.New(Global.Microsoft.VisualBasic.ApplicationServices.AuthenticationMode.Windows)
+        Me.IsSingleInstance = false
+        Me.EnableVisualStyles = true
+        Me.SaveMySettingsOnExit = true
+        Me.ShutDownStyle = Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterMainFormCloses
+    End Sub
+    
+    <Global.System.STAThreadAttribute()>  _
+    Friend Shared Sub Main(ByVal Args As String())
+        Try
+            Global.System.Windows.Forms.Application.SetCompatibleTextRenderingDefault(UseCompatibleTextRendering)
+        Finally
+        End Try
+        My.Application.Run(Args)
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerStepThroughAttribute()>  _
+    Protected Overrides Sub OnCreateMainForm()
+        Me.MainForm = My.Forms.FormПереводчик
+    End Sub
+End Class
+End Namespace

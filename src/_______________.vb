@@ -1,0 +1,4 @@
+Partial Public Class FormПереводчик
+    Inherits System.Windows.Forms.Form
+
+End Class
