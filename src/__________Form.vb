@@ -14,6 +14,7 @@ Partial Public Class FormПереводчик
     ''' </summary>
     Public Sub New()
         InitializeComponent()
+        AddLoadHandler(Me, New EventHandler(AddressOf OnFormLoad))
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()> _

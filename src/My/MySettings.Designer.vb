@@ -40,4 +40,15 @@ Partial Friend NotInheritable Class MySettings
         End Get
     End Property
 End Class
+
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute()> _
+    Friend Module MySettingsProperty
+
+        <Global.System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")> _
+        Friend ReadOnly Property Settings() As Global.Dranodex.My.MySettings
+            Get
+                Return Global.Dranodex.My.MySettings.Default
+            End Get
+        End Property
+    End Module
 End Namespace

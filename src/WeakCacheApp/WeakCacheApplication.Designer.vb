@@ -3,8 +3,8 @@ Option Explicit On
 
 
 Imports Dranodex
-Namespace Global.WeakCacheApp
-Friend Class WeakCacheApplication
+Namespace My
+Partial Friend Class MyApplication
     Inherits Global.Microsoft.VisualBasic.ApplicationServices.WindowsFormsApplicationBase
     
     <Global.System.Diagnostics.DebuggerStepThroughAttribute()>  _
@@ -14,15 +14,6 @@ Friend Class WeakCacheApplication
         Me.EnableVisualStyles = true
         Me.SaveMySettingsOnExit = true
         Me.ShutDownStyle = Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterMainFormCloses
-    End Sub
-    
-    <Global.System.STAThreadAttribute()>  _
-    Friend Shared Sub Main(ByVal Args As String())
-        Try
-            Global.System.Windows.Forms.Application.SetCompatibleTextRenderingDefault(UseCompatibleTextRendering)
-        Finally
-        End Try
-        My.Application.Run(Args)
     End Sub
     
     <Global.System.Diagnostics.DebuggerStepThroughAttribute()>  _
