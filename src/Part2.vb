@@ -147,7 +147,7 @@ Partial Public Class FormПереводчик
     ''' Always puts the panes side by side at half the width (e.g. 600 pixels gives 300). It
     ''' disables this command and enables the stacked one.
     ''' </summary>
-    Private Sub OnSplitOrientationChanged(e As Object, o As EventArgs)
+    Private Sub OnSplitOrientationChanged(e As Object, o As EventArgs) Handles VerticalButton.Click
         SetSplitOrientation(GetSplitContainer1(Me), Orientation.Vertical)
         SetSplitterDistance(GetSplitContainer1(Me), CInt(RoundValue(GetControlWidth(GetSplitContainer1(Me)) / 2)))
         SetItemEnabled(GetHorizontalButton(Me), True)

@@ -15,6 +15,7 @@ Partial Public Class FormПереводчик
     Public Sub New()
         InitializeComponent()
         AddLoadHandler(Me, New EventHandler(AddressOf OnFormLoad))
+        AddFormClosingHandler(Me, New FormClosingEventHandler(AddressOf ConfirmClosing))
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()> _

@@ -6,6 +6,7 @@
 Friend Module TestWindow
     Friend Const App As String = "#4398"
     Friend Const Section As String = "#4248"
+    Friend Answered As Integer
 
     Friend Function Open(ParamArray settings As String()) As Dranodex.FormПереводчик
         Try
@@ -15,6 +16,14 @@ Friend Module TestWindow
         For i As Integer = 0 To settings.Length - 1 Step 2
             SaveSetting(App, Section, settings(i), settings(i + 1))
         Next
+        Return Reopen()
+    End Function
+
+    ''' <summary>
+    ''' Closes the window without asking and opens it again on what it saved.
+    ''' </summary>
+    Friend Function Reopen() As Dranodex.FormПереводчик
+        Dranodex.My.MyProject.Forms.FormПереводчик.Dispose()
         Dim form As Dranodex.FormПереводчик = Dranodex.My.MyProject.Forms.FormПереводчик
         form.Show()
         Application.DoEvents()
@@ -26,17 +35,16 @@ Friend Module TestWindow
     End Function
 
     ''' <summary>
-    ''' Answers the next modal box: a timer closes every open form but the given ones.
+    ''' Answers the next modal box by closing it from a timer, and counts it in Answered.
     ''' </summary>
-    Friend Sub AnswerNextBox(ParamArray keep As Form())
+    Friend Sub AnswerNextBox()
         Dim timer As New Timer With {.Interval = 300}
         AddHandler timer.Tick,
             Sub()
-                For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
-                    If Array.IndexOf(keep, f) < 0 Then
-                        timer.Stop()
-                        f.Close()
-                    End If
+                For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToArray()
+                    timer.Stop()
+                    Answered += 1
+                    box.Close()
                 Next
             End Sub
         timer.Start()
