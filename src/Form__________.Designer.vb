@@ -207,6 +207,8 @@ Partial Class FormПереводчик
         Me.FindTextBox.MaxLength = 300
         Me.FindTextBox.Name = ""
         Me.FindTextBox.Size = New System.Drawing.Size(150, 25)
+        ' Mono sizes a ToolStripTextBox by its text, so an empty box would get no width.
+        Me.FindTextBox.Control.MinimumSize = Me.FindTextBox.Size
         '
         'Separator3
         '
