@@ -157,4 +157,58 @@ Partial Public Class FormПереводчик
         SetTextBoxText(GetWindowTextBox(Me), ResolveResource(4640))
         WriteRegistrySetting(ResolveResource(4398), ResolveResource(4248), ResolveResource(3988), ResolveResource(4640))
     End Sub
+
+    ''' <summary>
+    ''' Translates the original into the translation pane, in the direction that the toggle's
+    ''' caption names.
+    ''' </summary>
+    Private Sub HandleTranslate(sender As Object, e As EventArgs) Handles TranslateButton.Click
+        Dim startList, finishList As ListView
+        Dim termColumn, pairColumn As Integer
+        Dim result As String
+        ' Replaces each pair of a list in the text, its first column by its second, case ignored.
+        Dim replacePairs = Function(text As String, list As ListView) As String
+                               For Each item As ListViewItem In GetListViewItems(list)
+                                   text = Regex.Replace(text, Regex.Escape(item.Text), Function(m) GetListViewSubItems(item)(1).Text, RegexOptions.IgnoreCase)
+                               Next
+                               Return text
+                           End Function
+
+        ' The caption the load falls back to is Chechen to Russian. The other reads the main list
+        ' from its second column to its first.
+        If CompareStrings(GetItemText(GetLanguageToggleButton(Me)), ResolveResource(1676), True) = 0 Then
+            startList = GetStartListView(GetDictionaryForm(GetStoredValue()))
+            finishList = GetFinishListView(GetDictionaryForm(GetStoredValue()))
+            pairColumn = 1
+        Else
+            startList = GetRussianStartListView(GetDictionaryForm(GetStoredValue()))
+            finishList = GetRussianFinishListView(GetDictionaryForm(GetStoredValue()))
+            termColumn = 1
+        End If
+
+        result = GetTextBoxText(GetTextBox1(Me))
+        If IsButtonChecked(GetReplaceButton(Me)) Then
+            result = replacePairs(result, startList)
+        End If
+        ' Each run of letters or digits found in the main list becomes its pair; the rest stays.
+        result = Regex.Replace(result, "[\p{L}\p{N}]+",
+                               Function(word)
+                                   For Each item As ListViewItem In GetListViewItems(GetAvaListView(GetDictionaryForm(GetStoredValue())))
+                                       If CompareStrings(GetListViewSubItems(item)(termColumn).Text, word.Value, True) = 0 Then
+                                           Return GetListViewSubItems(item)(pairColumn).Text
+                                       End If
+                                   Next
+                                   Return word.Value
+                               End Function)
+        If IsButtonChecked(GetReplaceButton(Me)) Then
+            result = replacePairs(result, finishList)
+        End If
+        result = UppercaseFirst(result)
+
+        If IsButtonChecked(GetClearTranslationButton(Me)) Then
+            SetTextBoxText(GetTextBox3(Me), result)
+        Else
+            SetTextBoxText(GetTextBox3(Me), ConcatTwoStrings(GetTextBoxText(GetTextBox3(Me)), ConcatTwoStrings(vbCrLf, result)))
+        End If
+    End Sub
 End Class
