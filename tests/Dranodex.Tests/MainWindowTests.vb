@@ -1,9 +1,5 @@
 Public Class MainWindowTests
-    Implements IDisposable
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Dranodex.My.MyProject.Forms.FormПереводчик.Dispose()
-    End Sub
+    Inherits WindowTest
 
     <Fact>
     Public Sub DirectionToggleFlipsCaptionAndIsRestored()

@@ -1,5 +1,5 @@
 Public Class StartAndLoadTests
-    Implements IDisposable
+    Inherits WindowTest
 
     Private Class Start
         Inherits Dranodex.My.MyApplication
@@ -9,10 +9,6 @@ Public Class StartAndLoadTests
             Return MainForm
         End Function
     End Class
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Dranodex.My.MyProject.Forms.FormПереводчик.Dispose()
-    End Sub
 
     <Fact>
     Public Sub StartOpensTheTranslatorAsMainForm()

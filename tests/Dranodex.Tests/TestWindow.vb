@@ -50,3 +50,14 @@ Friend Module TestWindow
         timer.Start()
     End Sub
 End Module
+
+''' <summary>
+''' Closes the main window without asking after each test.
+''' </summary>
+Public MustInherit Class WindowTest
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Dranodex.My.MyProject.Forms.FormПереводчик.Dispose()
+    End Sub
+End Class

@@ -1,9 +1,5 @@
 Public Class TranslateTests
-    Implements IDisposable
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Dranodex.My.MyProject.Forms.FormПереводчик.Dispose()
-    End Sub
+    Inherits WindowTest
 
     Private Shared Function Translate(form As Dranodex.FormПереводчик, original As String) As String
         form.TextBox1.Text = original
