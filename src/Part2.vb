@@ -163,6 +163,7 @@ Partial Public Class FormПереводчик
     ''' caption names.
     ''' </summary>
     Private Sub HandleTranslate(sender As Object, e As EventArgs) Handles TranslateButton.Click
+        Dim dictionary As FormСловарь = GetDictionaryForm(GetStoredValue())
         Dim startList, finishList As ListView
         Dim termColumn, pairColumn As Integer
         Dim result As String
@@ -177,12 +178,12 @@ Partial Public Class FormПереводчик
         ' The caption the load falls back to is Chechen to Russian. The other reads the main list
         ' from its second column to its first.
         If CompareStrings(GetItemText(GetLanguageToggleButton(Me)), ResolveResource(1676), True) = 0 Then
-            startList = GetStartListView(GetDictionaryForm(GetStoredValue()))
-            finishList = GetFinishListView(GetDictionaryForm(GetStoredValue()))
+            startList = GetStartListView(dictionary)
+            finishList = GetFinishListView(dictionary)
             pairColumn = 1
         Else
-            startList = GetRussianStartListView(GetDictionaryForm(GetStoredValue()))
-            finishList = GetRussianFinishListView(GetDictionaryForm(GetStoredValue()))
+            startList = GetRussianStartListView(dictionary)
+            finishList = GetRussianFinishListView(dictionary)
             termColumn = 1
         End If
 
@@ -193,7 +194,7 @@ Partial Public Class FormПереводчик
         ' Each run of letters or digits found in the main list becomes its pair; the rest stays.
         result = Regex.Replace(result, "[\p{L}\p{N}]+",
                                Function(word)
-                                   For Each item As ListViewItem In GetListViewItems(GetAvaListView(GetDictionaryForm(GetStoredValue())))
+                                   For Each item As ListViewItem In GetListViewItems(GetAvaListView(dictionary))
                                        If CompareStrings(GetListViewSubItems(item)(termColumn).Text, word.Value, True) = 0 Then
                                            Return GetListViewSubItems(item)(pairColumn).Text
                                        End If
