@@ -23,14 +23,12 @@ Partial Public Class FormПереводчик
         Dim rez As Integer
         rez = MsgBox("Текст перевода может потеряться!..  Выйти?", _
                      MsgBoxStyle.OkCancel + _
-                     MsgBoxStyle.Critical + _
                      MsgBoxStyle.Question, _
                      "Переводчик")
-        ' Confirming ends the whole application through End, which stops execution at once, so
-        ' later closing events of this or other forms do not run.
+        ' Confirming lets the window close, and the application then ends through its normal
+        ' shutdown, which saves the settings.
         If rez = MsgBoxResult.Ok Then
             e.Cancel = 0
-            End
         Else
             ' Any answer but Ok, including dismissing the box, keeps the window open; 1 converts
             ' to True.

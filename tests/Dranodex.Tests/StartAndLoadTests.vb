@@ -20,6 +20,23 @@ Public Class StartAndLoadTests
     End Sub
 
     <Fact>
+    Public Sub OkInTheClosingBoxClosesTheWindowAndEndsTheRunThroughShutdown()
+        Dim start As New Start()
+        Dim shutDown As Boolean
+        AddHandler start.Shutdown, Sub() shutDown = True
+        Dim timer As New Timer With {.Interval = 300}
+        AddHandler timer.Tick,
+            Sub()
+                timer.Stop()
+                TestWindow.AnswerNextBox(DialogResult.OK)
+                Dranodex.My.MyProject.Forms.FormПереводчик.Close()
+            End Sub
+        timer.Start()
+        start.Run({})
+        Assert.True(shutDown)
+    End Sub
+
+    <Fact>
     Public Sub LoadRestoresSettingsAndFillsListsSizesAndLowerPane()
         Dim form = TestWindow.Open("#4120", "салам", "#4140", "привет", "#1630", "#4660",
                                    "#4044", "#4428", "#4014", "#4452", "#3988", "#4498")

@@ -35,16 +35,16 @@ Friend Module TestWindow
     End Function
 
     ''' <summary>
-    ''' Answers the next modal box by closing it from a timer, and counts it in Answered.
+    ''' Answers the next modal box from a timer, Cancel unless told, and counts it in Answered.
     ''' </summary>
-    Friend Sub AnswerNextBox()
+    Friend Sub AnswerNextBox(Optional answer As DialogResult = DialogResult.Cancel)
         Dim timer As New Timer With {.Interval = 300}
         AddHandler timer.Tick,
             Sub()
                 For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToArray()
                     timer.Stop()
                     Answered += 1
-                    box.Close()
+                    box.DialogResult = answer
                 Next
             End Sub
         timer.Start()
