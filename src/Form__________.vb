@@ -151,9 +151,9 @@ Partial Public Class FormПереводчик
             ' matched.
             SetSelectionLength(GetHelpTextBox(Me), GetTextLength(TrimSpaces(GetControlHostText(GetFindTextBox(Me)))))
             ScrollTextToCaret(GetHelpTextBox(Me))
-            ' The next search starts from here. For a 3-character term found at position 5,
-            ' the selection starts at 4, so the next search begins at 7.
-            _lastMatchPosition = GetSelectionStart(GetHelpTextBox(Me)) + GetTextLength(TrimSpaces(GetControlHostText(GetFindTextBox(Me))))
+            ' The next search starts just after the match. For a 3-character term found at
+            ' position 5, the selection starts at 4, so the next search begins at 8.
+            _lastMatchPosition = GetSelectionStart(GetHelpTextBox(Me)) + GetTextLength(TrimSpaces(GetControlHostText(GetFindTextBox(Me)))) + 1
         Else
             ShowMessageBox(ResolveResource(5680), MsgBoxStyle.OkOnly, Nothing)
             ' After a miss, the search wraps back to the start of the help text.

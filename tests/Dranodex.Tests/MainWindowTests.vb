@@ -117,6 +117,11 @@ Public Class MainWindowTests
         form.FindTextBox.Text = "ша"
         form.FindButton.PerformClick()
         Assert.Equal(text.IndexOf("ша"), form.HelpTextBox.SelectionStart)
+        form.FindTextBox.Text = "ш"
+        form.FindButton.PerformClick()
+        Dim first = form.HelpTextBox.SelectionStart
+        form.FindButton.PerformClick()
+        Assert.Equal(text.IndexOf("ш", first + 1), form.HelpTextBox.SelectionStart)
 
         form.FindTextBox.Text = ""
         Assert.False(form.FindButton.Enabled)
