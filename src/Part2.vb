@@ -68,6 +68,8 @@ Partial Public Class FormПереводчик
             SetComboSelectedIndex(GetComboBox1(Me), GetComboItemCount(GetComboItems(GetComboBox1(Me))) - 1)
         End Try
 
+        ' A family that is not installed leaves no family selected.
+        selectedIndex = -1
         For Each family In DirectCast(GetFontFamilies(), FontFamily())
             AddComboItem(GetComboItems(GetFontComboBox(Me)), GetFontFamilyName(family))
             If CompareStrings(GetFontName(GetControlFont(GetTextBox1(Me))), GetFontFamilyName(family), True) = 0 Then
