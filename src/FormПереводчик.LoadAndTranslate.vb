@@ -7,7 +7,7 @@ Partial Public Class FormПереводчик
     ''' Restores saved settings into the hidden text boxes first, because the checks below read
     ''' those boxes rather than the registry.
     ''' </summary>
-    Private Sub OnFormLoad(e As Object, o As EventArgs)
+    Private Sub OnFormLoad(sender As Object, e As EventArgs)
         Dim sizeValue As Byte
         Dim avaIndex, russianStartIndex, russianFinishIndex, startIndex, finishIndex, selectedIndex As Integer
         Dim startReader, russianStartReader, avaReader, finishReader, russianFinishReader As StringReader
@@ -149,7 +149,7 @@ Partial Public Class FormПереводчик
     ''' Always puts the panes side by side at half the width (e.g. 600 pixels gives 300). It
     ''' disables this command and enables the stacked one.
     ''' </summary>
-    Private Sub OnSplitOrientationChanged(e As Object, o As EventArgs) Handles VerticalButton.Click
+    Private Sub VerticalButton_Click(sender As Object, e As EventArgs) Handles VerticalButton.Click
         SetSplitOrientation(GetSplitContainer1(Me), Orientation.Vertical)
         SetSplitterDistance(GetSplitContainer1(Me), CInt(RoundValue(GetControlWidth(GetSplitContainer1(Me)) / 2)))
         SetItemEnabled(GetHorizontalButton(Me), True)
@@ -164,7 +164,7 @@ Partial Public Class FormПереводчик
     ''' Translates the original into the translation pane, in the direction that the toggle's
     ''' caption names.
     ''' </summary>
-    Private Sub HandleTranslate(sender As Object, e As EventArgs) Handles TranslateButton.Click
+    Private Sub TranslateButton_Click(sender As Object, e As EventArgs) Handles TranslateButton.Click
         Dim dictionary As FormСловарь = GetDictionaryForm(GetStoredValue())
         Dim startList, finishList As ListView
         Dim termColumn, pairColumn As Integer

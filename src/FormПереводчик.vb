@@ -3,7 +3,7 @@ Option Compare Text
 Partial Public Class FormПереводчик
     Inherits Form
 
-    Private Sub HandleFormLoad(sender As Object, e As EventArgs) Handles HorizontalButton.Click
+    Private Sub HorizontalButton_Click(sender As Object, e As EventArgs) Handles HorizontalButton.Click
         SetSplitOrientation(GetSplitContainer1(Me), Orientation.Horizontal)
         ' Puts the splitter at half the container height. A height of 401 gives 200.5, which
         ' CInt rounds to 200.
@@ -15,7 +15,7 @@ Partial Public Class FormПереводчик
         WriteRegistrySetting(ResolveResource(4398), ResolveResource(4248), ResolveResource(3988), ResolveResource(4498))
     End Sub
 
-    Private Sub HandleStatusRefresh(sender As Object, e As EventArgs) Handles LanguageToggleButton.Click
+    Private Sub LanguageToggleButton_Click(sender As Object, e As EventArgs) Handles LanguageToggleButton.Click
         ' The comparison ignores case. Any text other than resource 1676 switches to 1676, so
         ' the button always ends on one of the two values.
         If CompareStrings(GetItemText(GetLanguageToggleButton(Me)), ResolveResource(1676), True) = 0 Then
@@ -27,7 +27,7 @@ Partial Public Class FormПереводчик
         End If
     End Sub
 
-    Private Sub HandleLanguageSelected(sender As Object, e As EventArgs) Handles ClearTranslationButton.Click
+    Private Sub ClearTranslationButton_Click(sender As Object, e As EventArgs) Handles ClearTranslationButton.Click
         ' Flips the check state first, so the branch below reads the new state.
         If Not IsButtonChecked(GetClearTranslationButton(Me)) Then
             SetChecked(GetClearTranslationButton(Me), True)
@@ -46,7 +46,7 @@ Partial Public Class FormПереводчик
         End If
     End Sub
 
-    Private Sub HandleOptionChanged(sender As Object, e As EventArgs) Handles ReplaceButton.Click
+    Private Sub ReplaceButton_Click(sender As Object, e As EventArgs) Handles ReplaceButton.Click
         ' Same flip-then-apply order as the translation option.
         If Not IsButtonChecked(GetReplaceButton(Me)) Then
             SetChecked(GetReplaceButton(Me), True)
@@ -63,7 +63,7 @@ Partial Public Class FormПереводчик
         End If
     End Sub
 
-    Private Sub HandleTextLoaded(sender As Object, e As EventArgs) Handles TextBox1.TextChanged
+    Private Sub TextBox1_TextChanged(sender As Object, e As EventArgs) Handles TextBox1.TextChanged
         ' The count is the length of the whole text. The whole text is stored again on every
         ' call.
         SetItemText(GetCharCountLabel(Me), ConcatTwoStrings(IntToText(GetStringLength(GetTextBoxText(GetTextBox1(Me)))), ResolveResource(4698)))
@@ -76,17 +76,17 @@ Partial Public Class FormПереводчик
         WriteRegistrySetting(ResolveResource(4398), ResolveResource(4248), ResolveResource(4140), GetTextBoxText(GetTextBox3(Me)))
     End Sub
 
-    Private Sub RefreshStatusItems(sender As Object, e As EventArgs) Handles DeleteAllButton.Click
+    Private Sub DeleteAllButton_Click(sender As Object, e As EventArgs) Handles DeleteAllButton.Click
         ClearTextBox(GetTextBox1(Me))
         ClearTextBox(GetTextBox2(Me))
         ClearTextBox(GetTextBox3(Me))
     End Sub
 
-    Private Sub ShowSecondaryStatus(sender As Object, e As EventArgs) Handles DeleteOriginalButton.Click
+    Private Sub DeleteOriginalButton_Click(sender As Object, e As EventArgs) Handles DeleteOriginalButton.Click
         ClearTextBox(GetTextBox1(Me))
     End Sub
 
-    Private Sub ShowTertiaryStatus(sender As Object, e As EventArgs) Handles DeleteTranslationButton.Click
+    Private Sub DeleteTranslationButton_Click(sender As Object, e As EventArgs) Handles DeleteTranslationButton.Click
         ClearTextBox(GetTextBox3(Me))
     End Sub
 
@@ -140,7 +140,7 @@ Partial Public Class FormПереводчик
     Private Sub HandleEmptyEventTwo(sender As Object, e As EventArgs)
     End Sub
 
-    Private Sub HandleSearchResult(sender As Object, e As EventArgs) Handles FindButton.Click
+    Private Sub FindButton_Click(sender As Object, e As EventArgs) Handles FindButton.Click
         ' The search term is trimmed and both sides are lowercased. The result is treated as
         ' 1-based, and 0 means no match.
         If FindSubstringPosition(_lastMatchPosition, ToLowerText(GetTextBoxText(GetHelpTextBox(Me))), ToLowerText(TrimSpaces(GetControlHostText(GetFindTextBox(Me)))), CompareMethod.Text) <> 0 Then
@@ -161,11 +161,11 @@ Partial Public Class FormПереводчик
         End If
     End Sub
 
-    Private Sub HandleConfigSaved(sender As Object, e As EventArgs) Handles AboutButton.Click
+    Private Sub AboutButton_Click(sender As Object, e As EventArgs) Handles AboutButton.Click
         ShowControl(GetAboutText(GetStoredValue()))
     End Sub
 
-    Private Sub HandleCheckBoxToggled(sender As Object, e As EventArgs) Handles FindTextBox.TextChanged
+    Private Sub FindTextBox_TextChanged(sender As Object, e As EventArgs) Handles FindTextBox.TextChanged
         ' The find button is enabled only while the find box has text.
         If CompareStrings(GetControlHostText(GetFindTextBox(Me)), "", True) <> 0 Then
             SetItemEnabled(GetFindButton(Me), True)
