@@ -88,7 +88,7 @@ Partial Public Class FormПереводчик
 #End Region
 
 #Region "forms and lists"
-    Private Shared Function GetStoredValue() As My.MyProject.MyForms
+    Private Shared Function GetForms() As My.MyProject.MyForms
         Return My.Forms
     End Function
 
@@ -96,7 +96,7 @@ Partial Public Class FormПереводчик
         Return forms.FormСловарь
     End Function
 
-    Private Shared Function GetAboutText(forms As My.MyProject.MyForms) As AboutDranodex
+    Private Shared Function GetAboutForm(forms As My.MyProject.MyForms) As AboutDranodex
         Return forms.AboutDranodex
     End Function
 
@@ -154,7 +154,7 @@ Partial Public Class FormПереводчик
 #End Region
 
 #Region "resources and settings"
-    Private Shared Function GetWordStore() As Resources.ResourceManager
+    Private Shared Function GetResourceManager() As Resources.ResourceManager
         Return My.Resources.ResourceManager
     End Function
 
@@ -383,7 +383,7 @@ Partial Public Class FormПереводчик
     ''' <summary>
     ''' Repaints the form and its children, so the new font shows at once.
     ''' </summary>
-    Private Shared Sub UpdateFontSettings(form As Form)
+    Private Shared Sub RefreshForm(form As Form)
         form.Refresh()
     End Sub
 

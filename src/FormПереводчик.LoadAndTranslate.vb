@@ -84,65 +84,65 @@ Partial Public Class FormПереводчик
 
         ' The list is emptied first so the running index below, starting at 0, names the item just
         ' added.
-        While GetListViewItemCount(GetListViewItems(GetStartListView(GetDictionaryForm(GetStoredValue())))) <> 0
-            RemoveListViewItem(GetListViewItemAt(GetListViewItems(GetStartListView(GetDictionaryForm(GetStoredValue()))), 0))
+        While GetListViewItemCount(GetListViewItems(GetStartListView(GetDictionaryForm(GetForms())))) <> 0
+            RemoveListViewItem(GetListViewItemAt(GetListViewItems(GetStartListView(GetDictionaryForm(GetForms()))), 0))
         End While
-        startText = CStr(ConvertToText(LookupResource(GetWordStore(), ResolveResource(4522))))
+        startText = CStr(ConvertToText(LookupResource(GetResourceManager(), ResolveResource(4522))))
         startReader = New StringReader(startText)
         ' Each entry takes two lines: the first is the item text and the second is its sub-item.
         While PeekNextChar(startReader) <> -1
-            AddListViewItem(GetListViewItems(GetStartListView(GetDictionaryForm(GetStoredValue()))), ReadNextLine(startReader))
-            AddSubItemText(GetListViewSubItems(GetListViewItemAt(GetListViewItems(GetStartListView(GetDictionaryForm(GetStoredValue()))), startIndex)), ReadNextLine(startReader))
+            AddListViewItem(GetListViewItems(GetStartListView(GetDictionaryForm(GetForms()))), ReadNextLine(startReader))
+            AddSubItemText(GetListViewSubItems(GetListViewItemAt(GetListViewItems(GetStartListView(GetDictionaryForm(GetForms()))), startIndex)), ReadNextLine(startReader))
             startIndex = startIndex + 1
         End While
 
-        While GetListViewItemCount(GetListViewItems(GetRussianStartListView(GetDictionaryForm(GetStoredValue())))) <> 0
-            RemoveListViewItem(GetListViewItemAt(GetListViewItems(GetRussianStartListView(GetDictionaryForm(GetStoredValue()))), 0))
+        While GetListViewItemCount(GetListViewItems(GetRussianStartListView(GetDictionaryForm(GetForms())))) <> 0
+            RemoveListViewItem(GetListViewItemAt(GetListViewItems(GetRussianStartListView(GetDictionaryForm(GetForms()))), 0))
         End While
-        russianStartText = CStr(ConvertToText(LookupResource(GetWordStore(), ResolveResource(4542))))
+        russianStartText = CStr(ConvertToText(LookupResource(GetResourceManager(), ResolveResource(4542))))
         russianStartReader = New StringReader(russianStartText)
         While PeekNextChar(russianStartReader) <> -1
-            AddListViewItem(GetListViewItems(GetRussianStartListView(GetDictionaryForm(GetStoredValue()))), ReadNextLine(russianStartReader))
-            AddSubItemText(GetListViewSubItems(GetListViewItemAt(GetListViewItems(GetRussianStartListView(GetDictionaryForm(GetStoredValue()))), russianStartIndex)), ReadNextLine(russianStartReader))
+            AddListViewItem(GetListViewItems(GetRussianStartListView(GetDictionaryForm(GetForms()))), ReadNextLine(russianStartReader))
+            AddSubItemText(GetListViewSubItems(GetListViewItemAt(GetListViewItems(GetRussianStartListView(GetDictionaryForm(GetForms()))), russianStartIndex)), ReadNextLine(russianStartReader))
             russianStartIndex = russianStartIndex + 1
         End While
 
-        While GetListViewItemCount(GetListViewItems(GetAvaListView(GetDictionaryForm(GetStoredValue())))) <> 0
-            RemoveListViewItem(GetListViewItemAt(GetListViewItems(GetAvaListView(GetDictionaryForm(GetStoredValue()))), 0))
+        While GetListViewItemCount(GetListViewItems(GetAvaListView(GetDictionaryForm(GetForms())))) <> 0
+            RemoveListViewItem(GetListViewItemAt(GetListViewItems(GetAvaListView(GetDictionaryForm(GetForms()))), 0))
         End While
-        avaText = CStr(ConvertToText(LookupResource(GetWordStore(), ResolveResource(4562))))
+        avaText = CStr(ConvertToText(LookupResource(GetResourceManager(), ResolveResource(4562))))
         avaReader = New StringReader(avaText)
         While PeekNextChar(avaReader) <> -1
-            AddListViewItem(GetListViewItems(GetAvaListView(GetDictionaryForm(GetStoredValue()))), ReadNextLine(avaReader))
-            AddSubItemText(GetListViewSubItems(GetListViewItemAt(GetListViewItems(GetAvaListView(GetDictionaryForm(GetStoredValue()))), avaIndex)), ReadNextLine(avaReader))
+            AddListViewItem(GetListViewItems(GetAvaListView(GetDictionaryForm(GetForms()))), ReadNextLine(avaReader))
+            AddSubItemText(GetListViewSubItems(GetListViewItemAt(GetListViewItems(GetAvaListView(GetDictionaryForm(GetForms()))), avaIndex)), ReadNextLine(avaReader))
             avaIndex = avaIndex + 1
         End While
 
-        While GetListViewItemCount(GetListViewItems(GetFinishListView(GetDictionaryForm(GetStoredValue())))) <> 0
-            RemoveListViewItem(GetListViewItemAt(GetListViewItems(GetFinishListView(GetDictionaryForm(GetStoredValue()))), 0))
+        While GetListViewItemCount(GetListViewItems(GetFinishListView(GetDictionaryForm(GetForms())))) <> 0
+            RemoveListViewItem(GetListViewItemAt(GetListViewItems(GetFinishListView(GetDictionaryForm(GetForms()))), 0))
         End While
-        finishText = CStr(ConvertToText(LookupResource(GetWordStore(), ResolveResource(4572))))
+        finishText = CStr(ConvertToText(LookupResource(GetResourceManager(), ResolveResource(4572))))
         finishReader = New StringReader(finishText)
         While PeekNextChar(finishReader) <> -1
-            AddListViewItem(GetListViewItems(GetFinishListView(GetDictionaryForm(GetStoredValue()))), ReadNextLine(finishReader))
-            AddSubItemText(GetListViewSubItems(GetListViewItemAt(GetListViewItems(GetFinishListView(GetDictionaryForm(GetStoredValue()))), finishIndex)), ReadNextLine(finishReader))
+            AddListViewItem(GetListViewItems(GetFinishListView(GetDictionaryForm(GetForms()))), ReadNextLine(finishReader))
+            AddSubItemText(GetListViewSubItems(GetListViewItemAt(GetListViewItems(GetFinishListView(GetDictionaryForm(GetForms()))), finishIndex)), ReadNextLine(finishReader))
             finishIndex = finishIndex + 1
         End While
 
-        While GetListViewItemCount(GetListViewItems(GetRussianFinishListView(GetDictionaryForm(GetStoredValue())))) <> 0
-            RemoveListViewItem(GetListViewItemAt(GetListViewItems(GetRussianFinishListView(GetDictionaryForm(GetStoredValue()))), 0))
+        While GetListViewItemCount(GetListViewItems(GetRussianFinishListView(GetDictionaryForm(GetForms())))) <> 0
+            RemoveListViewItem(GetListViewItemAt(GetListViewItems(GetRussianFinishListView(GetDictionaryForm(GetForms()))), 0))
         End While
-        russianFinishText = CStr(ConvertToText(LookupResource(GetWordStore(), ResolveResource(4588))))
+        russianFinishText = CStr(ConvertToText(LookupResource(GetResourceManager(), ResolveResource(4588))))
         russianFinishReader = New StringReader(russianFinishText)
         While PeekNextChar(russianFinishReader) <> -1
-            AddListViewItem(GetListViewItems(GetRussianFinishListView(GetDictionaryForm(GetStoredValue()))), ReadNextLine(russianFinishReader))
-            AddSubItemText(GetListViewSubItems(GetListViewItemAt(GetListViewItems(GetRussianFinishListView(GetDictionaryForm(GetStoredValue()))), russianFinishIndex)), ReadNextLine(russianFinishReader))
+            AddListViewItem(GetListViewItems(GetRussianFinishListView(GetDictionaryForm(GetForms()))), ReadNextLine(russianFinishReader))
+            AddSubItemText(GetListViewSubItems(GetListViewItemAt(GetListViewItems(GetRussianFinishListView(GetDictionaryForm(GetForms()))), russianFinishIndex)), ReadNextLine(russianFinishReader))
             russianFinishIndex = russianFinishIndex + 1
         End While
 
         SetTextBoxText(GetHelpTextBox(Me), ToStringValue(LoadWordStore()))
         ' The count shown is taken from this one list only, not from all five.
-        SetItemText(GetWordCountLabel(Me), ConcatTwoStrings(ResolveResource(4604), IntToText(GetListViewItemCount(GetListViewItems(GetAvaListView(GetDictionaryForm(GetStoredValue())))))))
+        SetItemText(GetWordCountLabel(Me), ConcatTwoStrings(ResolveResource(4604), IntToText(GetListViewItemCount(GetListViewItems(GetAvaListView(GetDictionaryForm(GetForms())))))))
     End Sub
 
     ''' <summary>
@@ -165,7 +165,7 @@ Partial Public Class FormПереводчик
     ''' caption names.
     ''' </summary>
     Private Sub TranslateButton_Click(sender As Object, e As EventArgs) Handles TranslateButton.Click
-        Dim dictionary As FormСловарь = GetDictionaryForm(GetStoredValue())
+        Dim dictionary As FormСловарь = GetDictionaryForm(GetForms())
         Dim startList, finishList As ListView
         Dim termColumn, pairColumn As Integer
         Dim result As String

@@ -120,7 +120,7 @@ Partial Public Class FormПереводчик
         SetControlFont(GetTextBox1(Me), newFont)
         SetControlFont(GetTextBox3(Me), newFont)
         SetControlFont(GetHelpTextBox(Me), newFont)
-        UpdateFontSettings(Me)
+        RefreshForm(Me)
     End Sub
 
     Public Sub ChangeStyle()
@@ -162,7 +162,7 @@ Partial Public Class FormПереводчик
     End Sub
 
     Private Sub AboutButton_Click(sender As Object, e As EventArgs) Handles AboutButton.Click
-        ShowControl(GetAboutText(GetStoredValue()))
+        ShowControl(GetAboutForm(GetForms()))
     End Sub
 
     Private Sub FindTextBox_TextChanged(sender As Object, e As EventArgs) Handles FindTextBox.TextChanged
