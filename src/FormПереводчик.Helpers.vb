@@ -170,10 +170,6 @@ Partial Public Class FormПереводчик
         Return CStr(value)
     End Function
 
-    Private Shared Function ToStringValue(value As Object) As String
-        Return CStr(value)
-    End Function
-
     Private Shared Function PeekNextChar(reader As IO.StringReader) As Integer
         Return reader.Peek()
     End Function

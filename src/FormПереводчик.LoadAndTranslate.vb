@@ -12,7 +12,6 @@ Partial Public Class FormПереводчик
         Dim avaIndex, russianStartIndex, russianFinishIndex, startIndex, finishIndex, selectedIndex As Integer
         Dim startReader, russianStartReader, avaReader, finishReader, russianFinishReader As StringReader
         Dim fontSize As Integer
-        Dim avaText, russianStartText, russianFinishText, startText, finishText As String
         Dim family As FontFamily
 
         SetItemEnabled(GetFindButton(Me), False)
@@ -70,7 +69,7 @@ Partial Public Class FormПереводчик
 
         ' A family that is not installed leaves no family selected.
         selectedIndex = -1
-        For Each family In DirectCast(GetFontFamilies(), FontFamily())
+        For Each family In GetFontFamilies()
             AddComboItem(GetComboItems(GetFontComboBox(Me)), GetFontFamilyName(family))
             If CompareStrings(GetFontName(GetControlFont(GetTextBox1(Me))), GetFontFamilyName(family), True) = 0 Then
                 selectedIndex = GetComboItemCount(GetComboItems(GetFontComboBox(Me))) - 1
@@ -87,8 +86,7 @@ Partial Public Class FormПереводчик
         While GetListViewItemCount(GetListViewItems(GetStartListView(GetDictionaryForm(GetForms())))) <> 0
             RemoveListViewItem(GetListViewItemAt(GetListViewItems(GetStartListView(GetDictionaryForm(GetForms()))), 0))
         End While
-        startText = CStr(ConvertToText(LookupResource(GetResourceManager(), ResolveResource(4522))))
-        startReader = New StringReader(startText)
+        startReader = New StringReader(ConvertToText(LookupResource(GetResourceManager(), ResolveResource(4522))))
         ' Each entry takes two lines: the first is the item text and the second is its sub-item.
         While PeekNextChar(startReader) <> -1
             AddListViewItem(GetListViewItems(GetStartListView(GetDictionaryForm(GetForms()))), ReadNextLine(startReader))
@@ -99,8 +97,7 @@ Partial Public Class FormПереводчик
         While GetListViewItemCount(GetListViewItems(GetRussianStartListView(GetDictionaryForm(GetForms())))) <> 0
             RemoveListViewItem(GetListViewItemAt(GetListViewItems(GetRussianStartListView(GetDictionaryForm(GetForms()))), 0))
         End While
-        russianStartText = CStr(ConvertToText(LookupResource(GetResourceManager(), ResolveResource(4542))))
-        russianStartReader = New StringReader(russianStartText)
+        russianStartReader = New StringReader(ConvertToText(LookupResource(GetResourceManager(), ResolveResource(4542))))
         While PeekNextChar(russianStartReader) <> -1
             AddListViewItem(GetListViewItems(GetRussianStartListView(GetDictionaryForm(GetForms()))), ReadNextLine(russianStartReader))
             AddSubItemText(GetListViewSubItems(GetListViewItemAt(GetListViewItems(GetRussianStartListView(GetDictionaryForm(GetForms()))), russianStartIndex)), ReadNextLine(russianStartReader))
@@ -110,8 +107,7 @@ Partial Public Class FormПереводчик
         While GetListViewItemCount(GetListViewItems(GetAvaListView(GetDictionaryForm(GetForms())))) <> 0
             RemoveListViewItem(GetListViewItemAt(GetListViewItems(GetAvaListView(GetDictionaryForm(GetForms()))), 0))
         End While
-        avaText = CStr(ConvertToText(LookupResource(GetResourceManager(), ResolveResource(4562))))
-        avaReader = New StringReader(avaText)
+        avaReader = New StringReader(ConvertToText(LookupResource(GetResourceManager(), ResolveResource(4562))))
         While PeekNextChar(avaReader) <> -1
             AddListViewItem(GetListViewItems(GetAvaListView(GetDictionaryForm(GetForms()))), ReadNextLine(avaReader))
             AddSubItemText(GetListViewSubItems(GetListViewItemAt(GetListViewItems(GetAvaListView(GetDictionaryForm(GetForms()))), avaIndex)), ReadNextLine(avaReader))
@@ -121,8 +117,7 @@ Partial Public Class FormПереводчик
         While GetListViewItemCount(GetListViewItems(GetFinishListView(GetDictionaryForm(GetForms())))) <> 0
             RemoveListViewItem(GetListViewItemAt(GetListViewItems(GetFinishListView(GetDictionaryForm(GetForms()))), 0))
         End While
-        finishText = CStr(ConvertToText(LookupResource(GetResourceManager(), ResolveResource(4572))))
-        finishReader = New StringReader(finishText)
+        finishReader = New StringReader(ConvertToText(LookupResource(GetResourceManager(), ResolveResource(4572))))
         While PeekNextChar(finishReader) <> -1
             AddListViewItem(GetListViewItems(GetFinishListView(GetDictionaryForm(GetForms()))), ReadNextLine(finishReader))
             AddSubItemText(GetListViewSubItems(GetListViewItemAt(GetListViewItems(GetFinishListView(GetDictionaryForm(GetForms()))), finishIndex)), ReadNextLine(finishReader))
@@ -132,15 +127,14 @@ Partial Public Class FormПереводчик
         While GetListViewItemCount(GetListViewItems(GetRussianFinishListView(GetDictionaryForm(GetForms())))) <> 0
             RemoveListViewItem(GetListViewItemAt(GetListViewItems(GetRussianFinishListView(GetDictionaryForm(GetForms()))), 0))
         End While
-        russianFinishText = CStr(ConvertToText(LookupResource(GetResourceManager(), ResolveResource(4588))))
-        russianFinishReader = New StringReader(russianFinishText)
+        russianFinishReader = New StringReader(ConvertToText(LookupResource(GetResourceManager(), ResolveResource(4588))))
         While PeekNextChar(russianFinishReader) <> -1
             AddListViewItem(GetListViewItems(GetRussianFinishListView(GetDictionaryForm(GetForms()))), ReadNextLine(russianFinishReader))
             AddSubItemText(GetListViewSubItems(GetListViewItemAt(GetListViewItems(GetRussianFinishListView(GetDictionaryForm(GetForms()))), russianFinishIndex)), ReadNextLine(russianFinishReader))
             russianFinishIndex = russianFinishIndex + 1
         End While
 
-        SetTextBoxText(GetHelpTextBox(Me), ToStringValue(LoadWordStore()))
+        SetTextBoxText(GetHelpTextBox(Me), LoadWordStore())
         ' The count shown is taken from this one list only, not from all five.
         SetItemText(GetWordCountLabel(Me), ConcatTwoStrings(ResolveResource(4604), IntToText(GetListViewItemCount(GetListViewItems(GetAvaListView(GetDictionaryForm(GetForms())))))))
     End Sub

@@ -124,9 +124,8 @@ Partial Public Class FormПереводчик
     End Sub
 
     Public Sub ChangeStyle()
-        Dim кНовСтилШрифта As FontStyle = FontStyle.Regular
         ' Keeps the family and size, and only resets the style to Regular.
-        SetControlFont(GetTextBox1(Me), New Font(GetControlFont(GetTextBox1(Me)), кНовСтилШрифта))
+        SetControlFont(GetTextBox1(Me), New Font(GetControlFont(GetTextBox1(Me)), FontStyle.Regular))
     End Sub
 #End Region
 
@@ -177,38 +176,36 @@ Partial Public Class FormПереводчик
     Private Sub HandleEmptyEventThree(sender As Object, e As EventArgs)
     End Sub
 
-    Friend Shared Sub AddLoadHandler(form As Object, handler As Object)
-        ' DirectCast throws InvalidCastException unless form is a Form and handler is an
-        ' EventHandler.
-        AddHandler DirectCast(form, Form).Load, DirectCast(handler, EventHandler)
+    Friend Shared Sub AddLoadHandler(form As Form, handler As EventHandler)
+        AddHandler form.Load, handler
     End Sub
 
-    Friend Shared Sub AddFormClosingHandler(form As Object, handler As Object)
-        AddHandler DirectCast(form, Form).FormClosing, DirectCast(handler, FormClosingEventHandler)
+    Friend Shared Sub AddFormClosingHandler(form As Form, handler As FormClosingEventHandler)
+        AddHandler form.FormClosing, handler
     End Sub
 
-    Friend Shared Sub InvokeInitializeComponent(form As Object)
-        DirectCast(form, FormПереводчик).InitializeComponent()
+    Friend Shared Sub InvokeInitializeComponent(form As FormПереводчик)
+        form.InitializeComponent()
     End Sub
 
-    Friend Shared Sub DisposeObject(value As Object)
-        DirectCast(value, IDisposable).Dispose()
+    Friend Shared Sub DisposeObject(value As IDisposable)
+        value.Dispose()
     End Sub
 
-    Friend Shared Sub SetCheckBox1(form As Object, value As Object)
-        DirectCast(form, FormПереводчик).CheckBox1 = DirectCast(value, CheckBox)
+    Friend Shared Sub SetCheckBox1(form As FormПереводчик, value As CheckBox)
+        form.CheckBox1 = value
     End Sub
 
-    Friend Shared Sub SetToolStrip1(form As Object, value As Object)
-        DirectCast(form, FormПереводчик).ToolStrip1 = DirectCast(value, ToolStrip)
+    Friend Shared Sub SetToolStrip1(form As FormПереводчик, value As ToolStrip)
+        form.ToolStrip1 = value
     End Sub
 
-    Friend Shared Sub SetLanguageToolStripButton(form As Object, value As Object)
-        DirectCast(form, FormПереводчик).ToolStripButtonЧечРус = DirectCast(value, ToolStripButton)
+    Friend Shared Sub SetLanguageToolStripButton(form As FormПереводчик, value As ToolStripButton)
+        form.ToolStripButtonЧечРус = value
     End Sub
 
-    Friend Shared Sub SetToolStripSeparator6(form As Object, value As Object)
-        DirectCast(form, FormПереводчик).ToolStripSeparator6 = DirectCast(value, ToolStripSeparator)
+    Friend Shared Sub SetToolStripSeparator6(form As FormПереводчик, value As ToolStripSeparator)
+        form.ToolStripSeparator6 = value
     End Sub
 
 End Class
