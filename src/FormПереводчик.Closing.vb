@@ -28,11 +28,10 @@ Partial Public Class FormПереводчик
         ' Confirming lets the window close, and the application then ends through its normal
         ' shutdown, which saves the settings.
         If rez = MsgBoxResult.Ok Then
-            e.Cancel = 0
+            e.Cancel = False
         Else
-            ' Any answer but Ok, including dismissing the box, keeps the window open; 1 converts
-            ' to True.
-            e.Cancel = 1
+            ' Any answer but Ok, including dismissing the box, keeps the window open.
+            e.Cancel = True
         End If
     End Sub
 
