@@ -1,5 +1,3 @@
-Imports System.Drawing.Font
-
 Public Class FormСловарь
     Private Sub FormСловарь_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 

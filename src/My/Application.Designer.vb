@@ -2,7 +2,6 @@ Option Strict On
 Option Explicit On
 
 
-Imports Dranodex
 Namespace My
 Partial Friend Class MyApplication
     Inherits Global.Microsoft.VisualBasic.ApplicationServices.WindowsFormsApplicationBase
