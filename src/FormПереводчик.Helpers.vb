@@ -200,10 +200,6 @@ Partial Public Class FormПереводчик
         Return CStr(value)
     End Function
 
-    Private Shared Function GetStringLength(s As String) As Integer
-        Return Len(s)
-    End Function
-
     Private Shared Function GetTextLength(s As String) As Integer
         Return s.Length
     End Function

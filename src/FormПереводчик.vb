@@ -66,7 +66,7 @@ Partial Public Class FormПереводчик
     Private Sub TextBox1_TextChanged(sender As Object, e As EventArgs) Handles TextBox1.TextChanged
         ' The count is the length of the whole text. The whole text is stored again on every
         ' call.
-        SetItemText(GetCharCountLabel(Me), ConcatTwoStrings(IntToText(GetStringLength(GetTextBoxText(GetTextBox1(Me)))), ResolveResource(4698)))
+        SetItemText(GetCharCountLabel(Me), ConcatTwoStrings(IntToText(GetTextLength(GetTextBoxText(GetTextBox1(Me)))), ResolveResource(4698)))
         SetItemForeColor(GetCharCountLabel(Me), GetBlueColor())
         WriteRegistrySetting(ResolveResource(4398), ResolveResource(4248), ResolveResource(4120), GetTextBoxText(GetTextBox1(Me)))
     End Sub
